@@ -1,0 +1,4 @@
+Partial Class frmCalvolor
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class dsResultados
+
+End Class
