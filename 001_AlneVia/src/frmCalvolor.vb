@@ -64,6 +64,7 @@ Partial Public Class frmCalvolor
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
+        fi = New IO.FileInfo(Assembly.GetExecutingAssembly().Location)
         bbdd = New Datos.Datos(fi.DirectoryName & "\calvolor.accdb")
 
         If Not (bbdd.conectar()) Then
