@@ -38,6 +38,15 @@ Public Class PruebasAlneVia
         Next
     End Sub
 
+    ''' <summary>A scale with every item answered, calculated (CALCULAR) for norm group B.</summary>
+    Private Shared Function Calculado() As frmCalvolor
+        Dim form As New frmCalvolor
+        ResponderTodo(form)
+        form.rbB.Checked = True
+        Invocar(form.cmdCalcular, "OnClick", EventArgs.Empty)
+        Return form
+    End Function
+
     ''' <summary>Runs accion and closes the first dialog of type T that it opens, which it returns.</summary>
     Private Shared Function Dialogo(Of T As Form)(ByVal accion As Action) As T
         Dim abierto As T = Nothing
@@ -121,10 +130,7 @@ Public Class PruebasAlneVia
 
     <Fact>
     Public Sub CalcularDaLosResultadosElIndiceYElPerfil()
-        Dim form As New frmCalvolor
-        ResponderTodo(form)
-        form.rbB.Checked = True
-        Invocar(form.cmdCalcular, "OnClick", EventArgs.Empty)
+        Dim form As frmCalvolor = Calculado()
         ' Raw score 7 in every dimension: standard score 17, percentile 84 in norm group b.
         Assert.Equal(8, form.dsResultados.seccion1a.Rows.Count)
         For Each fila As AlneVia.dsResultados.seccion1aRow In form.dsResultados.seccion1a.Rows
@@ -138,10 +144,7 @@ Public Class PruebasAlneVia
 
     <Fact>
     Public Sub ElInformeMuestraLosParametrosYLosResultados()
-        Dim form As New frmCalvolor
-        ResponderTodo(form)
-        form.rbB.Checked = True
-        Invocar(form.cmdCalcular, "OnClick", EventArgs.Empty)
+        Dim form As frmCalvolor = Calculado()
         Dim informe As frmInforme = Dialogo(Of frmInforme)(Sub() Invocar(form.Button1, "OnClick", EventArgs.Empty))
         Dim texto As String = informe.ReportViewer1.Controls(0).Text
         For Each linea As String In {"parPuntuacionEstandarTotal: 136", "parIndiceCV: 118", "parPercentilIndiceCV: 83", "parBaremo: B", "par_idioma: es",
