@@ -8,8 +8,4 @@ Public Class frmAcercaDe
         lblVersion.Text = "Versión " & My.Application.Info.Version.ToString
         lblCopyright.Text = My.Application.Info.Copyright
     End Sub
-
-    Private Sub cmdAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAceptar.Click
-        Me.Close()
-    End Sub
 End Class

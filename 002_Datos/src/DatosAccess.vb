@@ -4,11 +4,13 @@
 ''' </summary>
 Public Class DatosAccess
     Private Shared carpeta As String = AppDomain.CurrentDomain.BaseDirectory
-    Private coordenadas As New dsCoordenadas
+    Private coordenadas As dsCoordenadas = leerCoordenadas()
 
-    Public Sub New()
-        coordenadas.ReadXml(carpeta & "dsCoordenadas.xml")
-    End Sub
+    Private Shared Function leerCoordenadas() As dsCoordenadas
+        Dim ds As New dsCoordenadas
+        ds.ReadXml(carpeta & "dsCoordenadas.xml")
+        Return ds
+    End Function
 
     ''' <summary>
     ''' The x of a dimension: the rows of coordenadas_x follow BE RI BM DP BF AU IS DR.
@@ -23,9 +25,7 @@ Public Class DatosAccess
     End Function
 
     Public Shared Function getFilaCV(ByVal indice As Integer) As Integer
-        Dim ds As New dsCoordenadas
-        ds.ReadXml(carpeta & "dsCoordenadas.xml")
-        Return CType(ds.indice_cv.Select("indice = " & indice)(0), dsCoordenadas.indice_cvRow).fila
+        Return CType(leerCoordenadas().indice_cv.Select("indice = " & indice)(0), dsCoordenadas.indice_cvRow).fila
     End Function
 
     ''' <summary>
