@@ -365,8 +365,11 @@ Partial Public Class frmCalvolor
     Private Sub gestionarGrafica()
 
         ' The blank template is reloaded on every run so earlier markers and lines are discarded.
-        ' Image.FromFile keeps perfil.jpg open while the image is in use.
+        ' Image.FromFile keeps perfil.jpg open while the image is in use, so the replaced image is
+        ' disposed.
+        Dim anterior As Image = Me.pbPerfil.Image
         Me.pbPerfil.Image = Image.FromFile(AppDomain.CurrentDomain.BaseDirectory + "perfil.jpg")
+        anterior.Dispose()
         Me.pbPerfil.Refresh()
         Dim g As Graphics = Graphics.FromImage(Me.pbPerfil.Image)
         Dim pAzul As New Pen(Color.Blue, 2)
@@ -402,6 +405,9 @@ Partial Public Class frmCalvolor
         ' apart, counting up from y = 467, e.g. fila_CV = 3 puts the box top at 467 - 63 = 404.
         Dim fila_CV As Integer = Datos.DatosAccess.getFilaCV(Integer.Parse(txtIndiceDeCalidadDeVida.Text)) + 1
         g.DrawRectangle(pNaranja, 560, 467 - (fila_CV * 21), 135, 15)
+        g.Dispose()
+        pAzul.Dispose()
+        pNaranja.Dispose()
         Me.pbPerfil.Refresh()
 
     End Sub
