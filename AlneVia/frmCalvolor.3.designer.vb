@@ -1,4 +1,0 @@
-Partial Class frmCalvolor
-    Inherits System.Windows.Forms.Form
-
-End Class
