@@ -18,7 +18,7 @@ Partial Public Class frmCalvolor
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents IdiomaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NuevaEscalaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents imagenesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents dsImagen As AlneVia.dsImagen
     Friend WithEvents dsResultados As AlneVia.dsResultados
@@ -107,7 +107,7 @@ Partial Public Class frmCalvolor
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents tabResultados As System.Windows.Forms.TabControl
     Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdInforme As System.Windows.Forms.Button
     Friend WithEvents txtPercentilDelIndiceDeCalidadDeVida As System.Windows.Forms.TextBox
     Friend WithEvents txtPuntuacionEstandarTotal As System.Windows.Forms.TextBox
     Friend WithEvents txtIndiceDeCalidadDeVida As System.Windows.Forms.TextBox
@@ -123,7 +123,7 @@ Partial Public Class frmCalvolor
     Friend WithEvents grdResultados As System.Windows.Forms.DataGridView
     Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
     Friend WithEvents pbPerfil As System.Windows.Forms.PictureBox
-    Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcercaDeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn

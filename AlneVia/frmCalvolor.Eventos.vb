@@ -413,7 +413,7 @@ Partial Public Class frmCalvolor
     End Sub
 
 
-    Private Sub cmdInforme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdInforme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInforme.Click
 
         ' The report expects all five parameters. Index 3, the norm group, is set last and is sent
         ' in upper case, while getBaremo receives lower case.
@@ -446,7 +446,7 @@ Partial Public Class frmCalvolor
     ''' <summary>
     ''' The confirmation is asked in the current language, and a new scale keeps that language.
     ''' </summary>
-    Private Sub IdiomaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IdiomaToolStripMenuItem.Click
+    Private Sub NuevaEscalaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuevaEscalaToolStripMenuItem.Click
         Dim resultado As Boolean
 
         If idiomafrm = "cat" Then
@@ -458,7 +458,7 @@ Partial Public Class frmCalvolor
         End If
     End Sub
 
-    Private Sub AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AToolStripMenuItem.Click
+    Private Sub AcercaDeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem.Click
         Dim about As New frmAcercaDe
         about.ShowDialog()
     End Sub

@@ -53,12 +53,12 @@ Partial Class frmCalvolor
         Me.seccion1aBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.dsResultados = New AlneVia.dsResultados
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
-        Me.IdiomaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NuevaEscalaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AcercaDeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TabPage9 = New System.Windows.Forms.TabPage
         Me.tabResultados = New System.Windows.Forms.TabControl
         Me.TabPage11 = New System.Windows.Forms.TabPage
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.cmdInforme = New System.Windows.Forms.Button
         Me.txtPercentilDelIndiceDeCalidadDeVida = New System.Windows.Forms.TextBox
         Me.txtPuntuacionEstandarTotal = New System.Windows.Forms.TextBox
         Me.txtIndiceDeCalidadDeVida = New System.Windows.Forms.TextBox
@@ -216,24 +216,24 @@ Partial Class frmCalvolor
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IdiomaToolStripMenuItem, Me.AToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NuevaEscalaToolStripMenuItem, Me.AcercaDeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1042, 24)
         Me.MenuStrip1.TabIndex = 2
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'IdiomaToolStripMenuItem
+        'NuevaEscalaToolStripMenuItem
         '
-        Me.IdiomaToolStripMenuItem.Name = "IdiomaToolStripMenuItem"
-        Me.IdiomaToolStripMenuItem.Size = New System.Drawing.Size(82, 20)
-        Me.IdiomaToolStripMenuItem.Text = "Nova escala"
+        Me.NuevaEscalaToolStripMenuItem.Name = "NuevaEscalaToolStripMenuItem"
+        Me.NuevaEscalaToolStripMenuItem.Size = New System.Drawing.Size(82, 20)
+        Me.NuevaEscalaToolStripMenuItem.Text = "Nova escala"
         '
-        'AToolStripMenuItem
+        'AcercaDeToolStripMenuItem
         '
-        Me.AToolStripMenuItem.Name = "AToolStripMenuItem"
-        Me.AToolStripMenuItem.Size = New System.Drawing.Size(80, 20)
-        Me.AToolStripMenuItem.Text = "Acerca de..."
+        Me.AcercaDeToolStripMenuItem.Name = "AcercaDeToolStripMenuItem"
+        Me.AcercaDeToolStripMenuItem.Size = New System.Drawing.Size(80, 20)
+        Me.AcercaDeToolStripMenuItem.Text = "Acerca de..."
         '
         'TabPage9
         '
@@ -261,7 +261,7 @@ Partial Class frmCalvolor
         'TabPage11
         '
         Me.TabPage11.BackColor = System.Drawing.Color.FromArgb(CType(CType(162, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(193, Byte), Integer))
-        Me.TabPage11.Controls.Add(Me.Button1)
+        Me.TabPage11.Controls.Add(Me.cmdInforme)
         Me.TabPage11.Controls.Add(Me.txtPercentilDelIndiceDeCalidadDeVida)
         Me.TabPage11.Controls.Add(Me.txtPuntuacionEstandarTotal)
         Me.TabPage11.Controls.Add(Me.txtIndiceDeCalidadDeVida)
@@ -278,18 +278,18 @@ Partial Class frmCalvolor
         Me.TabPage11.TabIndex = 0
         Me.TabPage11.Text = "Resultats"
         '
-        'Button1
+        'cmdInforme
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Image = My.Resources.Resources.bookcase_48x48
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Button1.Location = New System.Drawing.Point(95, 330)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 75)
-        Me.Button1.TabIndex = 24
-        Me.Button1.Text = "INFORME"
-        Me.Button1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdInforme.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdInforme.Image = My.Resources.Resources.bookcase_48x48
+        Me.cmdInforme.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.cmdInforme.Location = New System.Drawing.Point(95, 330)
+        Me.cmdInforme.Name = "cmdInforme"
+        Me.cmdInforme.Size = New System.Drawing.Size(100, 75)
+        Me.cmdInforme.TabIndex = 24
+        Me.cmdInforme.Text = "INFORME"
+        Me.cmdInforme.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.cmdInforme.UseVisualStyleBackColor = True
         '
         'txtPercentilDelIndiceDeCalidadDeVida
         '

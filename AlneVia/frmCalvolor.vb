@@ -27,13 +27,13 @@ Partial Public Class frmCalvolor
             idiomafrm = "es"
 
             If idiomafrm = "cat" Then
-                IdiomaToolStripMenuItem.Text = "Nova escala"
+                NuevaEscalaToolStripMenuItem.Text = "Nova escala"
                 TabControl1.TabPages(8).Text = "Resultats"
                 tabResultados.TabPages(0).Text = "Resultats"
                 tabResultados.TabPages(1).Text = "Perfil de qualitat de vida"
             Else
                 Me.Text = "Escala Calvolor (versión en castellano)"
-                IdiomaToolStripMenuItem.Text = "Nueva escala"
+                NuevaEscalaToolStripMenuItem.Text = "Nueva escala"
                 ' Index 8 is the ninth page, after the eight item tabs 0 to 7. It is set after
                 ' nuevaEscala, so this text replaces any name the loop there gave that page.
                 TabControl1.TabPages(8).Text = "Resultados"

@@ -145,7 +145,7 @@ Public Class PruebasAlneVia
     <Fact>
     Public Sub ElInformeMuestraLosParametrosYLosResultados()
         Dim form As frmCalvolor = Calculado()
-        Dim informe As frmInforme = Dialogo(Of frmInforme)(Sub() Invocar(form.Button1, "OnClick", EventArgs.Empty))
+        Dim informe As frmInforme = Dialogo(Of frmInforme)(Sub() Invocar(form.cmdInforme, "OnClick", EventArgs.Empty))
         Dim texto As String = informe.ReportViewer1.Controls(0).Text
         For Each linea As String In {"parPuntuacionEstandarTotal: 136", "parIndiceCV: 118", "parPercentilIndiceCV: 83", "parBaremo: B", "par_idioma: es",
                                      "dimensiones=Bienestar emocional | pdt=7 | pestandar=17 | pdimensiones=84",
@@ -157,7 +157,7 @@ Public Class PruebasAlneVia
     <Fact>
     Public Sub AcercaDeMuestraElProductoYSuVersion()
         Dim form As New frmCalvolor
-        Dim acerca As frmAcercaDe = Dialogo(Of frmAcercaDe)(Sub() form.AToolStripMenuItem.PerformClick())
+        Dim acerca As frmAcercaDe = Dialogo(Of frmAcercaDe)(Sub() form.AcercaDeToolStripMenuItem.PerformClick())
         Assert.Equal("AlneVia", acerca.lblProducto.Text)
         Assert.Contains("1.0.0", acerca.lblVersion.Text)
     End Sub
