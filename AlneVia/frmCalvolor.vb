@@ -80,7 +80,7 @@ Partial Public Class frmCalvolor
     ''' headers and results headers for idioma.
     ''' </summary>
     Private Sub nuevaEscala(ByVal idioma As String)
-        Dim da As OleDb.OleDbCommand
+        Dim comando As OleDb.OleDbCommand
         Dim sql As String
         Dim n As Integer
         Dim dsCabeceraGrid As DataSet
@@ -101,27 +101,27 @@ Partial Public Class frmCalvolor
         sql = sql & "ORDER BY numero "
 
         ds1 = New DataSet
-        da = New OleDb.OleDbCommand(sql)
+        comando = New OleDb.OleDbCommand(sql)
         ' One command is reused for all eight queries, with only the category value changed.
         ' Category n fills dsn and then grdFichan, so the order decides which tab shows which
         ' items.
-        da.Parameters.Add("@idcategoria", OleDb.OleDbType.Integer)
-        da.Parameters("@idcategoria").Value = 1
-        ds1 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 2
-        ds2 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 3
-        ds3 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 4
-        ds4 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 5
-        ds5 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 6
-        ds6 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 7
-        ds7 = bbdd.getDatos(da)
-        da.Parameters("@idcategoria").Value = 8
-        ds8 = bbdd.getDatos(da)
+        comando.Parameters.Add("@idcategoria", OleDb.OleDbType.Integer)
+        comando.Parameters("@idcategoria").Value = 1
+        ds1 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 2
+        ds2 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 3
+        ds3 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 4
+        ds4 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 5
+        ds5 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 6
+        ds6 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 7
+        ds7 = bbdd.getDatos(comando)
+        comando.Parameters("@idcategoria").Value = 8
+        ds8 = bbdd.getDatos(comando)
 
         rellenaGrid(grdFicha1, ds1)
         rellenaGrid(grdFicha2, ds2)

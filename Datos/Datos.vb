@@ -52,14 +52,14 @@ Public Class Datos
     ''' "pestandar;percentil" of the raw score pdt of a dimension in the norm group baremo (a to d).
     ''' </summary>
     Public Function getBaremo(ByVal baremo As String, ByVal pdt As String, ByVal dimension As String) As String
-        Dim da As New OleDb.OleDbCommand("SELECT pestandar, percentil FROM baremos WHERE baremo=@baremo AND pdt=@pdt AND dimension=@dimension")
-        da.Parameters.Add("@baremo", OleDb.OleDbType.VarChar)
-        da.Parameters("@baremo").Value = baremo
-        da.Parameters.Add("@pdt", OleDb.OleDbType.Integer)
-        da.Parameters("@pdt").Value = pdt
-        da.Parameters.Add("@dimension", OleDb.OleDbType.VarChar)
-        da.Parameters("@dimension").Value = dimension
-        Dim fila As DataRow = getDatos(da).Tables(0).Rows(0)
+        Dim comando As New OleDb.OleDbCommand("SELECT pestandar, percentil FROM baremos WHERE baremo=@baremo AND pdt=@pdt AND dimension=@dimension")
+        comando.Parameters.Add("@baremo", OleDb.OleDbType.VarChar)
+        comando.Parameters("@baremo").Value = baremo
+        comando.Parameters.Add("@pdt", OleDb.OleDbType.Integer)
+        comando.Parameters("@pdt").Value = pdt
+        comando.Parameters.Add("@dimension", OleDb.OleDbType.VarChar)
+        comando.Parameters("@dimension").Value = dimension
+        Dim fila As DataRow = getDatos(comando).Tables(0).Rows(0)
         Return fila("pestandar").ToString & ";" & fila("percentil").ToString
     End Function
 End Class
