@@ -22,7 +22,6 @@ Partial Public Class frmCalvolor
         If Not (bbdd.conectar()) Then
             MessageBox.Show("Error al conectar con la base de datos")
         Else
-            idusuario = idusuario
             nuevaEscala("es")
             idiomafrm = "es"
 
@@ -70,7 +69,6 @@ Partial Public Class frmCalvolor
         If Not (bbdd.conectar()) Then
             MessageBox.Show("Error al conectar con la base de datos")
         Else
-            idusuario = idusuario
             nuevaEscala(idioma)
             idiomafrm = idioma
         End If
@@ -100,7 +98,6 @@ Partial Public Class frmCalvolor
         sql = sql & "WHERE idcategoria=@idcategoria "
         sql = sql & "ORDER BY numero "
 
-        ds1 = New DataSet
         comando = New OleDb.OleDbCommand(sql)
         ' One command is reused for all eight queries, with only the category value changed.
         ' Category n fills dsn and then grdFichan, so the order decides which tab shows which
@@ -141,7 +138,6 @@ Partial Public Class frmCalvolor
         desactivaChecks(grdFicha7)
         desactivaChecks(grdFicha8)
 
-        dsCabeceraGrid = New DataSet
         dsCabeceraGrid = bbdd.getItems(idioma)
         ' Tab page n takes the name from row n, in the order getItems returns them. If there are
         ' more rows than pages, the TabPages indexer throws.
@@ -150,7 +146,6 @@ Partial Public Class frmCalvolor
         Next
 
         Dim dsCab As DataSet
-        dsCab = New DataSet
         dsCab = bbdd.getCabeceraGrids(idioma)
         ' Every grid gets the same four header rows, so getCabeceraGrids must return at least four
         ' rows or the row indexer throws.
