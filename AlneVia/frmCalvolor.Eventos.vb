@@ -129,31 +129,21 @@ Partial Public Class frmCalvolor
     ''' name to point at the right dimension.
     ''' </summary>
     Private Function validarCampos() As String
-        Dim resultado As Boolean
+        If Not validaGrid(grdFicha1) Then Return TabControl1.TabPages.Item(0).Text
 
-        resultado = validaGrid(grdFicha1)
-        If Not resultado Then Return TabControl1.TabPages.Item(0).Text
+        If Not validaGrid(grdFicha2) Then Return TabControl1.TabPages.Item(1).Text
 
-        resultado = validaGrid(grdFicha2)
-        If Not resultado Then Return TabControl1.TabPages.Item(1).Text
+        If Not validaGrid(grdFicha3) Then Return TabControl1.TabPages.Item(2).Text
 
-        resultado = validaGrid(grdFicha3)
-        If Not resultado Then Return TabControl1.TabPages.Item(2).Text
+        If Not validaGrid(grdFicha4) Then Return TabControl1.TabPages.Item(3).Text
 
-        resultado = validaGrid(grdFicha4)
-        If Not resultado Then Return TabControl1.TabPages.Item(3).Text
+        If Not validaGrid(grdFicha5) Then Return TabControl1.TabPages.Item(4).Text
 
-        resultado = validaGrid(grdFicha5)
-        If Not resultado Then Return TabControl1.TabPages.Item(4).Text
+        If Not validaGrid(grdFicha6) Then Return TabControl1.TabPages.Item(5).Text
 
-        resultado = validaGrid(grdFicha6)
-        If Not resultado Then Return TabControl1.TabPages.Item(5).Text
+        If Not validaGrid(grdFicha7) Then Return TabControl1.TabPages.Item(6).Text
 
-        resultado = validaGrid(grdFicha7)
-        If Not resultado Then Return TabControl1.TabPages.Item(6).Text
-
-        resultado = validaGrid(grdFicha8)
-        If Not resultado Then Return TabControl1.TabPages.Item(7).Text
+        If Not validaGrid(grdFicha8) Then Return TabControl1.TabPages.Item(7).Text
 
         Return String.Empty
     End Function
@@ -205,7 +195,6 @@ Partial Public Class frmCalvolor
 
             Dim baremo As String
             Dim resultado() As String
-            Dim textoCadena As String
 
             ' If no option is checked, norm group "d" is used.
             If rbA.Checked Then
@@ -227,10 +216,7 @@ Partial Public Class frmCalvolor
             ' getBaremo returns "standard;percentile" for the norm group, raw score and dimension
             ' code. Integer.Parse throws if the first field is not a whole number, and a string
             ' without ';' makes resultado(1) fail.
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion1.Text, "BE")
-            Dim sep(0) As Char
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion1.Text, "BE").Split(";"c)
             ' The total is the sum of the eight standard scores, e.g. eight dimensions scoring 10
             ' give indice_total = 80.
             indice_total = indice_total + (Integer.Parse(resultado(0)))
@@ -244,9 +230,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(1).dimensiones = "Relacions interpersonals"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion2.Text, "RI")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion2.Text, "RI").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(1).pdt = txtPuntuacion2.Text
             dsResultados.seccion1a(1).pestandar = resultado(0)
@@ -258,9 +242,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(2).dimensiones = "Benestar material"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion3.Text, "BM")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion3.Text, "BM").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(2).pdt = txtPuntuacion3.Text
             dsResultados.seccion1a(2).pestandar = resultado(0)
@@ -272,9 +254,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(3).dimensiones = "Desenvolupament personal"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion4.Text, "DP")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion4.Text, "DP").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(3).pdt = txtPuntuacion4.Text
             dsResultados.seccion1a(3).pestandar = resultado(0)
@@ -286,9 +266,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(4).dimensiones = "Benestar fisic"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion5.Text, "BF")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion5.Text, "BF").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(4).pdt = txtPuntuacion5.Text
             dsResultados.seccion1a(4).pestandar = resultado(0)
@@ -300,9 +278,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(5).dimensiones = "Autodeterminació"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion6.Text, "AU")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion6.Text, "AU").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(5).pdt = txtPuntuacion6.Text
             dsResultados.seccion1a(5).pestandar = resultado(0)
@@ -314,9 +290,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(6).dimensiones = "Inclusió social"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion7.Text, "IS")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion7.Text, "IS").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(6).pdt = txtPuntuacion7.Text
             dsResultados.seccion1a(6).pestandar = resultado(0)
@@ -328,9 +302,7 @@ Partial Public Class frmCalvolor
                 dsResultados.seccion1a(7).dimensiones = "Drets"
             End If
 
-            textoCadena = bbdd.getBaremo(baremo, txtPuntuacion8.Text, "DE")
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = bbdd.getBaremo(baremo, txtPuntuacion8.Text, "DE").Split(";"c)
             indice_total = indice_total + (Integer.Parse(resultado(0)))
             dsResultados.seccion1a(7).pdt = txtPuntuacion8.Text
             dsResultados.seccion1a(7).pestandar = resultado(0)
@@ -339,9 +311,7 @@ Partial Public Class frmCalvolor
             txtPuntuacionEstandarTotal.Text = indice_total.ToString
 
             ' The summed standard scores map to "index;percentile" for the whole scale.
-            textoCadena = Datos.DatosAccess.getIndiceCV_Percentil(indice_total)
-            sep(0) = ";"
-            resultado = textoCadena.Split(sep)
+            resultado = Datos.DatosAccess.getIndiceCV_Percentil(indice_total).Split(";"c)
             txtIndiceDeCalidadDeVida.Text = resultado(0)
             txtPercentilDelIndiceDeCalidadDeVida.Text = resultado(1)
 
@@ -447,14 +417,10 @@ Partial Public Class frmCalvolor
     ''' The confirmation is asked in the current language, and a new scale keeps that language.
     ''' </summary>
     Private Sub NuevaEscalaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuevaEscalaToolStripMenuItem.Click
-        Dim resultado As Boolean
-
         If idiomafrm = "cat" Then
-            resultado = MessageBox.Show("¿Desitja iniciar una nova escala?", "Nova escala", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes
-            If resultado Then nuevaEscala(idiomafrm)
+            If MessageBox.Show("¿Desitja iniciar una nova escala?", "Nova escala", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then nuevaEscala(idiomafrm)
         Else
-            resultado = MessageBox.Show("¿Desea iniciar una nueva escala?", "Nueva escala", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes
-            If resultado Then nuevaEscala(idiomafrm)
+            If MessageBox.Show("¿Desea iniciar una nueva escala?", "Nueva escala", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then nuevaEscala(idiomafrm)
         End If
     End Sub
 
