@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' The jobs of the scale, run through the program's own forms and handlers.
+''' What the scale does, run through the program's own forms and handlers.
 ''' </summary>
 Public Class PruebasAlneVia
 
